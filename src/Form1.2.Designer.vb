@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents RadioButtonA4 As RadioButton
+    Friend WithEvents RadioButtonDimensioniPersonali As RadioButton
+    Friend WithEvents PanelDimensioni As Panel
+    Friend WithEvents TextBoxDimH As TextBox
+    Friend WithEvents TextBoxDimW As TextBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents PanelFoglio As Panel
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents TextBoxMargineSottoVerticale1 As TextBox
+    Friend WithEvents TextBoxMargineSopraVerticale1 As TextBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents EsciToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TextBoxMargineSinistraVerticale1 As TextBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents CB_LineaSingolaVerticale1 As CheckBox
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents ButtonColoreVerticale1 As Button
+    Friend WithEvents Label7 As Label
+    Friend WithEvents LabelSpessoreVerticale1 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents HScrollBarVerticale1 As HScrollBar
+    Friend WithEvents FileToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ApriFoglioToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SalvaFoglioToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Label10 As Label
+    Friend WithEvents ButtonColoreFoglio As Button
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents LabelSpessoreVerticale3 As Label
+    Friend WithEvents Label17 As Label
+    Friend WithEvents HScrollBarVerticale3 As HScrollBar
+    Friend WithEvents ButtonColoreVerticale3 As Button
+    Friend WithEvents Label18 As Label
+    Friend WithEvents CB_LineaSingolaVerticale3 As CheckBox
+    Friend WithEvents TextBoxMargineSopraVerticale3 As TextBox
+    Friend WithEvents Label19 As Label
+    Friend WithEvents TextBoxMargineSottoVerticale3 As TextBox
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents TextBoxMargineSinistraVerticale3 As TextBox
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents LabelSpessoreVerticale2 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents HScrollBarVerticale2 As HScrollBar
+End Class

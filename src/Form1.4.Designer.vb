@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxDxVertRip1 As TextBox
+    Friend WithEvents TextBoxDistanzaVertRip1 As TextBox
+    Friend WithEvents Label41 As Label
+    Friend WithEvents LabelSpessoreVertRip1 As Label
+    Friend WithEvents Label26 As Label
+    Friend WithEvents HScrollBarSpessoreVertRip1 As HScrollBar
+    Friend WithEvents BtnColoreVertRip1 As Button
+    Friend WithEvents Label32 As Label
+    Friend WithEvents CB_AttivoVertRip1 As CheckBox
+    Friend WithEvents TextBoxSopraVertRip1 As TextBox
+    Friend WithEvents Label38 As Label
+    Friend WithEvents TextBoxSottoVertRip1 As TextBox
+    Friend WithEvents Label39 As Label
+    Friend WithEvents Label40 As Label
+    Friend WithEvents TextBoxSnVertRip1 As TextBox
+    Friend WithEvents GroupBox10 As GroupBox
+    Friend WithEvents Label51 As Label
+    Friend WithEvents TextBoxDxVertRip3 As TextBox
+    Friend WithEvents TextBoxDistanzaVertRip3 As TextBox
+    Friend WithEvents Label52 As Label
+    Friend WithEvents LabelSpessoreVertRip3 As Label
+    Friend WithEvents Label54 As Label
+    Friend WithEvents HScrollBarSpessoreVertRip3 As HScrollBar
+    Friend WithEvents BtnColoreVertRip3 As Button
+    Friend WithEvents Label55 As Label
+    Friend WithEvents CB_AttivoVertRip3 As CheckBox
+    Friend WithEvents TextBoxSopraVertRip3 As TextBox
+    Friend WithEvents Label56 As Label
+    Friend WithEvents TextBoxSottoVertRip3 As TextBox
+    Friend WithEvents Label57 As Label
+    Friend WithEvents Label58 As Label
+    Friend WithEvents TextBoxSnVertRip3 As TextBox
+    Friend WithEvents GroupBox9 As GroupBox
+    Friend WithEvents Label43 As Label
+    Friend WithEvents TextBoxDxVertRip2 As TextBox
+    Friend WithEvents TextBoxDistanzaVertRip2 As TextBox
+    Friend WithEvents Label44 As Label
+    Friend WithEvents LabelSpessoreVertRip2 As Label
+    Friend WithEvents Label46 As Label
+    Friend WithEvents HScrollBarSpessoreVertRip2 As HScrollBar
+    Friend WithEvents BtnColoreVertRip2 As Button
+    Friend WithEvents Label47 As Label
+    Friend WithEvents CB_AttivoVertRip2 As CheckBox
+    Friend WithEvents TextBoxSopraVertRip2 As TextBox
+    Friend WithEvents Label48 As Label
+    Friend WithEvents TextBoxSottoVertRip2 As TextBox
+    Friend WithEvents Label49 As Label
+    Friend WithEvents Label50 As Label
+    Friend WithEvents TextBoxSnVertRip2 As TextBox
+    Friend WithEvents GroupBox13 As GroupBox
+    Friend WithEvents Label72 As Label
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxSottoOrRip3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxDistanzaOrRip3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents LabelSpessoreOrRip3 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents HScrollBarSpessoreOrRip3 As System.Windows.Forms.HScrollBar
+    Friend WithEvents BtnColoreOrRip3 As System.Windows.Forms.Button
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents CB_AttivoOrRip3 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxSnOrRip3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDxOrRip3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxSopraOrRip3 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxSottoOrRip2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxDistanzaOrRip2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents LabelSpessoreOrRip2 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents HScrollBarSpessoreOrRip2 As System.Windows.Forms.HScrollBar
+    Friend WithEvents BtnColoreOrRip2 As System.Windows.Forms.Button
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents CB_AttivoOrRip2 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxSnOrRip2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDxOrRip2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxSopraOrRip2 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxSottoOrRip1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxDistanzaOrRip1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents LabelSpessoreOrRip1 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents HScrollBarSpessoreOrRip1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents BtnColoreOrRip1 As System.Windows.Forms.Button
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents CB_AttivoOrRip1 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxSnOrRip1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDxOrRip1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxSopraOrRip1 As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+End Class

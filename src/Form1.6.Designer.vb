@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxAltezzaRettangoli3 As TextBox
+    Friend WithEvents Label93 As Label
+    Friend WithEvents Label94 As Label
+    Friend WithEvents TextBoxSottoRettangoli3 As TextBox
+    Friend WithEvents TextBoxDistanzaRettangoli3 As TextBox
+    Friend WithEvents Label95 As Label
+    Friend WithEvents Label96 As Label
+    Friend WithEvents ButtonColoreRettangoli3 As Button
+    Friend WithEvents Label97 As Label
+    Friend WithEvents CheckBoxRettangoliAttivi3 As CheckBox
+    Friend WithEvents TextBoxSnRettangoli3 As TextBox
+    Friend WithEvents Label98 As Label
+    Friend WithEvents TextBoxDxRettangoli3 As TextBox
+    Friend WithEvents Label99 As Label
+    Friend WithEvents Label100 As Label
+    Friend WithEvents TextBoxSopraRettangoli3 As TextBox
+    Friend WithEvents GroupBox15 As GroupBox
+    Friend WithEvents TextBoxAltezzaRettangoli2 As TextBox
+    Friend WithEvents Label85 As Label
+    Friend WithEvents Label86 As Label
+    Friend WithEvents TextBoxSottoRettangoli2 As TextBox
+    Friend WithEvents TextBoxDistanzaRettangoli2 As TextBox
+    Friend WithEvents Label87 As Label
+    Friend WithEvents Label88 As Label
+    Friend WithEvents ButtonColoreRettangoli2 As Button
+    Friend WithEvents Label89 As Label
+    Friend WithEvents CheckBoxRettangoliAttivi2 As CheckBox
+    Friend WithEvents TextBoxSnRettangoli2 As TextBox
+    Friend WithEvents Label90 As Label
+    Friend WithEvents TextBoxDxRettangoli2 As TextBox
+    Friend WithEvents Label91 As Label
+    Friend WithEvents Label92 As Label
+    Friend WithEvents TextBoxSopraRettangoli2 As TextBox
+    Friend WithEvents GroupBox14 As GroupBox
+    Friend WithEvents TextBoxAltezzaRettangoli1 As TextBox
+    Friend WithEvents Label74 As Label
+    Friend WithEvents Label53 As Label
+    Friend WithEvents TextBoxSottoRettangoli1 As TextBox
+    Friend WithEvents TextBoxDistanzaRettangoli1 As TextBox
+    Friend WithEvents Label66 As Label
+    Friend WithEvents Label80 As Label
+    Friend WithEvents ButtonColoreRettangoli1 As Button
+    Friend WithEvents Label81 As Label
+    Friend WithEvents CheckBoxRettangoliAttivi1 As CheckBox
+    Friend WithEvents TextBoxSnRettangoli1 As TextBox
+    Friend WithEvents Label82 As Label
+    Friend WithEvents TextBoxDxRettangoli1 As TextBox
+    Friend WithEvents Label83 As Label
+    Friend WithEvents Label84 As Label
+    Friend WithEvents TextBoxSopraRettangoli1 As TextBox
+    Friend WithEvents InformazioniToolStripMenuItem As ToolStripMenuItem
+End Class
