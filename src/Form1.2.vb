@@ -43,6 +43,9 @@ Partial Public Class Form1
         ' with the page size.
         imgFoglio = New Bitmap(100, 100)
         risoluzioneImmagine = imgFoglio.HorizontalResolution
+        ' Under Mono a new bitmap reports a resolution of 0 where Windows gives it the screen's, so
+        ' the screen's is read instead; otherwise CreaPagina would never draw.
+        If risoluzioneImmagine < 1 Then risoluzioneImmagine = CreateGraphics().DpiX
         Call CreaPagina()
     End Sub
     Private Sub Me_Resize(sender As Object, e As EventArgs) Handles Me.Resize

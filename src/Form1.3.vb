@@ -536,6 +536,83 @@ Partial Public Class Form1
         AggiornaControlli()
     End Sub
 
+    ''' <summary>
+    ''' Puts every loaded value back into its control, then redraws the page. The A4 button is
+    ''' chosen when the sheet is 794 x 1123, the custom size otherwise.
+    ''' </summary>
+    Private Sub AggiornaControlli()
+        TextBoxDimW.Text = larghezzaFoglio.ToString.Trim
+        TextBoxDimH.Text = altezzaFoglio.ToString.Trim
+        If larghezzaFoglio = 794 And altezzaFoglio = 1123 Then
+            RadioButtonA4.Checked = True
+        Else
+            RadioButtonDimensioniPersonali.Checked = True
+        End If
+        ButtonColoreFoglio.BackColor = coloreFoglio
+
+        AggiornaLineaVerticale(lineaVerticaleSingola1, CB_LineaSingolaVerticale1, TextBoxMargineSopraVerticale1, TextBoxMargineSottoVerticale1, TextBoxMargineSinistraVerticale1, ButtonColoreVerticale1, HScrollBarVerticale1, LabelSpessoreVerticale1)
+        AggiornaLineaVerticale(lineaVerticaleSingola2, CB_LineaSingolaVerticale2, TextBoxMargineSopraVerticale2, TextBoxMargineSottoVerticale2, TextBoxMargineSinistraVerticale2, ButtonColoreVerticale2, HScrollBarVerticale2, LabelSpessoreVerticale2)
+        AggiornaLineaVerticale(lineaVerticaleSingola3, CB_LineaSingolaVerticale3, TextBoxMargineSopraVerticale3, TextBoxMargineSottoVerticale3, TextBoxMargineSinistraVerticale3, ButtonColoreVerticale3, HScrollBarVerticale3, LabelSpessoreVerticale3)
+        AggiornaLineaOrizzontale(lineaOrizzontaleSingola1, CB_LineaSingolaOrizzontale1, TextBoxMargineSopraOrizzontale1, TextBoxMargineSnOrizzontale1, TextBoxMargineDxOrizzontale1, ButtonColoreOrizzontale1, HScrollBarOrizzontale1, LabelSpessoreOrizzontale1)
+        AggiornaLineaOrizzontale(lineaOrizzontaleSingola2, CB_LineaSingolaOrizzontale2, TextBoxMargineSopraOrizzontale2, TextBoxMargineSnOrizzontale2, TextBoxMargineDxOrizzontale2, ButtonColoreOrizzontale2, HScrollBarOrizzontale2, LabelSpessoreOrizzontale2)
+        AggiornaLineaOrizzontale(lineaOrizzontaleSingola3, CB_LineaSingolaOrizzontale3, TextBoxMargineSopraOrizzontale3, TextBoxMargineSnOrizzontale3, TextBoxMargineDxOrizzontale3, ButtonColoreOrizzontale3, HScrollBarOrizzontale3, LabelSpessoreOrizzontale3)
+        AggiornaLineeRipetute(lineeVerticaliRipetute1, CB_AttivoVertRip1, TextBoxSopraVertRip1, TextBoxSottoVertRip1, TextBoxSnVertRip1, TextBoxDxVertRip1, TextBoxDistanzaVertRip1, BtnColoreVertRip1, HScrollBarSpessoreVertRip1, LabelSpessoreVertRip1)
+        AggiornaLineeRipetute(lineeVerticaliRipetute2, CB_AttivoVertRip2, TextBoxSopraVertRip2, TextBoxSottoVertRip2, TextBoxSnVertRip2, TextBoxDxVertRip2, TextBoxDistanzaVertRip2, BtnColoreVertRip2, HScrollBarSpessoreVertRip2, LabelSpessoreVertRip2)
+        AggiornaLineeRipetute(lineeVerticaliRipetute3, CB_AttivoVertRip3, TextBoxSopraVertRip3, TextBoxSottoVertRip3, TextBoxSnVertRip3, TextBoxDxVertRip3, TextBoxDistanzaVertRip3, BtnColoreVertRip3, HScrollBarSpessoreVertRip3, LabelSpessoreVertRip3)
+        AggiornaLineeRipetute(lineeOrizzontaliRipetute1, CB_AttivoOrRip1, TextBoxSopraOrRip1, TextBoxSottoOrRip1, TextBoxSnOrRip1, TextBoxDxOrRip1, TextBoxDistanzaOrRip1, BtnColoreOrRip1, HScrollBarSpessoreOrRip1, LabelSpessoreOrRip1)
+        AggiornaLineeRipetute(lineeOrizzontaliRipetute2, CB_AttivoOrRip2, TextBoxSopraOrRip2, TextBoxSottoOrRip2, TextBoxSnOrRip2, TextBoxDxOrRip2, TextBoxDistanzaOrRip2, BtnColoreOrRip2, HScrollBarSpessoreOrRip2, LabelSpessoreOrRip2)
+        AggiornaLineeRipetute(lineeOrizzontaliRipetute3, CB_AttivoOrRip3, TextBoxSopraOrRip3, TextBoxSottoOrRip3, TextBoxSnOrRip3, TextBoxDxOrRip3, TextBoxDistanzaOrRip3, BtnColoreOrRip3, HScrollBarSpessoreOrRip3, LabelSpessoreOrRip3)
+        AggiornaRettangoli(rettangoli1, CheckBoxRettangoliAttivi1, TextBoxSopraRettangoli1, TextBoxSottoRettangoli1, TextBoxSnRettangoli1, TextBoxDxRettangoli1, TextBoxDistanzaRettangoli1, ButtonColoreRettangoli1, TextBoxAltezzaRettangoli1)
+        AggiornaRettangoli(rettangoli2, CheckBoxRettangoliAttivi2, TextBoxSopraRettangoli2, TextBoxSottoRettangoli2, TextBoxSnRettangoli2, TextBoxDxRettangoli2, TextBoxDistanzaRettangoli2, ButtonColoreRettangoli2, TextBoxAltezzaRettangoli2)
+        AggiornaRettangoli(rettangoli3, CheckBoxRettangoliAttivi3, TextBoxSopraRettangoli3, TextBoxSottoRettangoli3, TextBoxSnRettangoli3, TextBoxDxRettangoli3, TextBoxDistanzaRettangoli3, ButtonColoreRettangoli3, TextBoxAltezzaRettangoli3)
+        CreaPagina()
+    End Sub
+
+    Private Sub AggiornaLineaVerticale(lineaV As ClassLineaVerticale, attiva As CheckBox, sopra As TextBox, sotto As TextBox, sn As TextBox, colore As Button, spessore As HScrollBar, etichetta As Label)
+        attiva.Checked = lineaV.attiva
+        sopra.Text = lineaV.margineSopra.ToString.Trim
+        sotto.Text = lineaV.margineSotto.ToString.Trim
+        sn.Text = lineaV.margineSn.ToString.Trim
+        colore.BackColor = lineaV.colore
+        AggiornaSpessore(spessore, etichetta, lineaV.spessore)
+    End Sub
+
+    Private Sub AggiornaLineaOrizzontale(lineaV As ClassLineaOrizzontale, attiva As CheckBox, sopra As TextBox, sn As TextBox, dx As TextBox, colore As Button, spessore As HScrollBar, etichetta As Label)
+        attiva.Checked = lineaV.attiva
+        sopra.Text = lineaV.margineSopra.ToString.Trim
+        sn.Text = lineaV.margineSn.ToString.Trim
+        dx.Text = lineaV.margineDx.ToString.Trim
+        colore.BackColor = lineaV.colore
+        AggiornaSpessore(spessore, etichetta, lineaV.spessore)
+    End Sub
+
+    Private Sub AggiornaLineeRipetute(lineaV As ClasseLineeRipetute, attive As CheckBox, sopra As TextBox, sotto As TextBox, sn As TextBox, dx As TextBox, distanza As TextBox, colore As Button, spessore As HScrollBar, etichetta As Label)
+        attive.Checked = lineaV.attive
+        sopra.Text = lineaV.margineSopra.ToString.Trim
+        sotto.Text = lineaV.margineSotto.ToString.Trim
+        sn.Text = lineaV.margineSn.ToString.Trim
+        dx.Text = lineaV.margineDx.ToString.Trim
+        distanza.Text = lineaV.distanza.ToString.Trim
+        colore.BackColor = lineaV.colore
+        AggiornaSpessore(spessore, etichetta, lineaV.spessore)
+    End Sub
+
+    Private Sub AggiornaRettangoli(rettangolo As ClasseRettangoli, attivi As CheckBox, sopra As TextBox, sotto As TextBox, sn As TextBox, dx As TextBox, distanza As TextBox, colore As Button, altezza As TextBox)
+        attivi.Checked = rettangolo.attivi
+        sopra.Text = rettangolo.margineSopra.ToString.Trim
+        sotto.Text = rettangolo.margineSotto.ToString.Trim
+        sn.Text = rettangolo.margineSn.ToString.Trim
+        dx.Text = rettangolo.margineDx.ToString.Trim
+        distanza.Text = rettangolo.distanza.ToString.Trim
+        colore.BackColor = rettangolo.colore
+        altezza.Text = rettangolo.altezza.ToString.Trim
+    End Sub
+
+    Private Sub AggiornaSpessore(spessore As HScrollBar, etichetta As Label, valore As Integer)
+        spessore.Value = valore
+        etichetta.Text = "spessore " & valore.ToString.Trim
+    End Sub
+
     Private Sub CaricaParametriFoglio(stringa As String)
         ' Indexes 0, 1 and 2 follow the width#height#colour order written by StringaFoglio.
         Dim ele() As String = stringa.Split(New Char() {"#"c})

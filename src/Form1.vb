@@ -22,6 +22,33 @@ Partial Public Class Form1
     Private coloreFoglio As Color       'colore del foglio
 
     'CLASSI OGGETTI VISUALI CURVE/RETTE
+    Public Class ClassLineaVerticale
+        Public attiva As Boolean
+        Public margineSopra, margineSotto, margineSn As Integer
+        Public colore As Color
+        Public spessore As Integer
+    End Class
+
+    Public Class ClassLineaOrizzontale
+        Public attiva As Boolean
+        Public margineSopra, margineSn, margineDx As Integer
+        Public colore As Color
+        Public spessore As Integer
+    End Class
+
+    Public Class ClasseLineeRipetute
+        Public attive As Boolean
+        Public margineSopra, margineSotto, margineSn, margineDx, distanza As Integer
+        Public colore As Color
+        Public spessore As Integer
+    End Class
+
+    Public Class ClasseRettangoli
+        Public attivi As Boolean
+        Public margineSopra, margineSotto, margineSn, margineDx, distanza As Integer
+        Public colore As Color
+        Public altezza As Integer
+    End Class
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer

@@ -1,0 +1,16 @@
+794#1123#255,255,255
+disattiva#0#0#0#0,0,0#1
+disattiva#0#0#0#0,0,0#1
+disattiva#0#0#0#0,0,0#1
+disattiva#0#0#0#0,0,0#1
+disattiva#0#0#0#0,0,0#1
+disattiva#0#0#0#0,0,0#1
+disattiva#0#0#0#0#10#0,0,0#1
+disattiva#0#0#0#0#10#0,0,0#1
+disattiva#0#0#0#0#10#0,0,0#1
+disattiva#0#0#0#0#10#0,0,0#1
+disattiva#0#0#0#0#10#0,0,0#1
+disattiva#0#0#0#0#10#0,0,0#1
+disattiva#0#0#0#0#10#0,0,0#10
+disattiva#0#0#0#0#10#0,0,0#10
+disattiva#0#0#0#0#10#0,0,0#10
