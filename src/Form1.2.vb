@@ -62,6 +62,9 @@ Partial Public Class Form1
         Call SalvaDatiSuFile(fileArchivioDefault)
         Application.Exit()
     End Sub
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
+        MessageBox.Show(My.Application.Info.Title & " " & My.Application.Info.Version.ToString, "Informazioni")
+    End Sub
 #Region "CREAZIONE FOGLIO"
     ''' <summary>
     ''' All paths hang off the executable's folder. The trailing backslash lets a file name be

@@ -353,6 +353,49 @@ Partial Public Class Form1
 #End Region
 
 #Region "salvataggio e apertura file dati"
+    ''' <summary>
+    ''' A new empty sheet: a white A4 page with every group inactive. The groups keep their other
+    ''' values, so every control stays within its range.
+    ''' </summary>
+    Private Sub NuovoToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles NuovoToolStripMenuItem1.Click
+        larghezzaFoglio = 794
+        altezzaFoglio = 1123
+        coloreFoglio = Color.White
+        lineaVerticaleSingola1.attiva = False
+        lineaVerticaleSingola2.attiva = False
+        lineaVerticaleSingola3.attiva = False
+        lineaOrizzontaleSingola1.attiva = False
+        lineaOrizzontaleSingola2.attiva = False
+        lineaOrizzontaleSingola3.attiva = False
+        lineeVerticaliRipetute1.attive = False
+        lineeVerticaliRipetute2.attive = False
+        lineeVerticaliRipetute3.attive = False
+        lineeOrizzontaliRipetute1.attive = False
+        lineeOrizzontaliRipetute2.attive = False
+        lineeOrizzontaliRipetute3.attive = False
+        rettangoli1.attivi = False
+        rettangoli2.attivi = False
+        rettangoli3.attivi = False
+        AggiornaControlli()
+    End Sub
+
+    Private Sub EsportaImmagineToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EsportaImmagineToolStripMenuItem.Click
+        Dim saveFileDialog As New SaveFileDialog
+        saveFileDialog.Filter = "Immagini PNG|*.png"
+        saveFileDialog.Title = "Esporta l'immagine del foglio"
+        saveFileDialog.InitialDirectory = cartellaImmagini
+        If saveFileDialog.ShowDialog() = DialogResult.OK Then
+            EsportaImmagine(saveFileDialog.FileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Saves the full-size page bitmap, not the scaled preview, as a PNG.
+    ''' </summary>
+    Private Sub EsportaImmagine(nomeFile As String)
+        imgFoglio.Save(nomeFile, Imaging.ImageFormat.Png)
+    End Sub
+
     Private Sub SalvaFoglioToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalvaFoglioToolStripMenuItem.Click
         Dim saveFileDialog As New SaveFileDialog
         saveFileDialog.Filter = "Schemi fogli|*.csc"

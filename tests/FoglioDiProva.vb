@@ -33,8 +33,9 @@ Friend NotInheritable Class FoglioDiProva
         Return righe
     End Function
 
+    ''' <summary>Starts the form; with righe Nothing, on the default.csc that is there.</summary>
     Public Sub New(righe As String())
-        File.WriteAllLines(FileDefault, righe)
+        If righe IsNot Nothing Then File.WriteAllLines(FileDefault, righe)
         Form = New Form1
         Form.Show()
         For i As Integer = 1 To 5
