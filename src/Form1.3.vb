@@ -384,16 +384,10 @@ Partial Public Class Form1
         saveFileDialog.Filter = "Immagini PNG|*.png"
         saveFileDialog.Title = "Esporta l'immagine del foglio"
         saveFileDialog.InitialDirectory = cartellaImmagini
+        ' The full-size page bitmap is saved, not the scaled preview.
         If saveFileDialog.ShowDialog() = DialogResult.OK Then
-            EsportaImmagine(saveFileDialog.FileName)
+            imgFoglio.Save(saveFileDialog.FileName, Imaging.ImageFormat.Png)
         End If
-    End Sub
-
-    ''' <summary>
-    ''' Saves the full-size page bitmap, not the scaled preview, as a PNG.
-    ''' </summary>
-    Private Sub EsportaImmagine(nomeFile As String)
-        imgFoglio.Save(nomeFile, Imaging.ImageFormat.Png)
     End Sub
 
     Private Sub SalvaFoglioToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalvaFoglioToolStripMenuItem.Click

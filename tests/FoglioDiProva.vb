@@ -71,9 +71,74 @@ Friend NotInheritable Class FoglioDiProva
         Solleva(barra, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, valore))
     End Sub
 
-    ''' <summary>Calls one of Form1's private members by name.</summary>
-    Public Function Chiama(nome As String, ParamArray argomenti() As Object) As Object
-        Return GetType(Form1).GetMethod(nome, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, argomenti)
+    ''' <summary>How many pixels of row y, or of column x, have the colour.</summary>
+    Public Function ContaRiga(y As Integer, colore As Color) As Integer
+        Return Enumerable.Range(0, Immagine.Width).Count(Function(x) Immagine.GetPixel(x, y).ToArgb = colore.ToArgb)
+    End Function
+
+    Public Function ContaColonna(x As Integer, colore As Color) As Integer
+        Return Enumerable.Range(0, Immagine.Height).Count(Function(y) Immagine.GetPixel(x, y).ToArgb = colore.ToArgb)
+    End Function
+
+    ''' <summary>
+    ''' Runs apri, which opens a modal window, and hands that window to risposta once it shows;
+    ''' risposta must close it.
+    ''' </summary>
+    Public Sub RispondiAlDialogo(apri As Action, risposta As Action(Of Form))
+        Using orologio As New Timer With {.Interval = 100}
+            AddHandler orologio.Tick,
+                Sub()
+                    For Each aperta As Form In Application.OpenForms
+                        If aperta IsNot Form And aperta.Visible Then
+                            orologio.Stop()
+                            risposta(aperta)
+                            Exit For
+                        End If
+                    Next
+                End Sub
+            orologio.Start()
+            apri()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Shows the button's tab, clicks the button and picks colore in the ColorDialog it opens,
+    ''' then presses OK, or closes the dialog (Cancel) when conferma is False.
+    ''' </summary>
+    Public Sub ScegliColore(pulsante As Button, colore As Color, Optional conferma As Boolean = True)
+        If TypeOf pulsante.Parent.Parent Is TabPage Then Form.TabControl1.SelectedTab = CType(pulsante.Parent.Parent, TabPage)
+        RispondiAlDialogo(AddressOf pulsante.PerformClick,
+            Sub(dialogo)
+                For Each campo As FieldInfo In dialogo.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
+                    Dim valore As Object = campo.GetValue(dialogo)
+                    If TypeOf valore Is ColorDialog Then CType(valore, ColorDialog).Color = colore
+                Next
+                If conferma Then
+                    dialogo.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                Else
+                    dialogo.Close()
+                End If
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a menu item that opens a file dialog, types nomeFile and presses pulsante ("Save" or
+    ''' "Open"), or closes the dialog (Cancel) when nomeFile is Nothing. Returns the name of the
+    ''' folder the dialog opened on.
+    ''' </summary>
+    Public Function RispondiAlFile(voce As ToolStripMenuItem, nomeFile As String, Optional pulsante As String = Nothing) As String
+        Dim cartella As String = Nothing
+        RispondiAlDialogo(AddressOf voce.PerformClick,
+            Sub(dialogo)
+                cartella = dialogo.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType().Name = "DirComboBox").Text
+                If nomeFile Is Nothing Then
+                    dialogo.Close()
+                Else
+                    dialogo.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = nomeFile
+                    dialogo.Controls.OfType(Of Button)().First(Function(b) b.Text = pulsante).PerformClick()
+                End If
+            End Sub)
+        Return cartella
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -29,22 +29,28 @@ Public Class MenuTests
     End Function
 
     <Fact>
-    Public Sub SalvaFoglioScriveI16RecordDelFoglio()
+    Public Sub SalvaFoglioScriveI16RecordDelFoglioEAnnullaNonScriveNulla()
         Dim nomeFile As String = FileTemporaneo(".csc")
+        Dim archivio As String = Path.GetDirectoryName(FoglioDiProva.FileDefault)
         Using prova As New FoglioDiProva(SchedaCompleta())
-            prova.Chiama("SalvaDatiSuFile", nomeFile)
+            Assert.Equal("Archivio", prova.RispondiAlFile(prova.Form.SalvaFoglioToolStripMenuItem, nomeFile, "Save"))
+            Assert.Equal(SchedaCompleta(), File.ReadAllLines(nomeFile))
+            Dim prima As String() = Directory.GetFiles(archivio)
+            prova.RispondiAlFile(prova.Form.SalvaFoglioToolStripMenuItem, Nothing)
+            Assert.Equal(prima, Directory.GetFiles(archivio))
+            Assert.Equal(SchedaCompleta(), File.ReadAllLines(FoglioDiProva.FileDefault))
         End Using
-        Assert.Equal(SchedaCompleta(), File.ReadAllLines(nomeFile))
         File.Delete(nomeFile)
     End Sub
 
     <Fact>
     Public Sub ApriFoglioMostraIlFoglioApertoERisalvaGliStessiRecord()
         Dim nomeFile As String = FileTemporaneo(".csc")
+        Dim risalvato As String = FileTemporaneo(".csc")
         File.WriteAllLines(nomeFile, SchedaCompleta())
         Using prova As New FoglioDiProva(FoglioDiProva.SchedaVuota())
             Dim f As Form1 = prova.Form
-            prova.Chiama("CaricaFileDatiFoglio", nomeFile)
+            Assert.Equal("Archivio", prova.RispondiAlFile(f.ApriFoglioToolStripMenuItem, nomeFile, "Open"))
             Assert.True(f.RadioButtonDimensioniPersonali.Checked)
             Assert.Equal("600", f.TextBoxDimW.Text)
             Assert.Equal(Color.FromArgb(250, 240, 200).ToArgb, f.ButtonColoreFoglio.BackColor.ToArgb)
@@ -59,10 +65,11 @@ Public Class MenuTests
             Assert.Equal(Color.FromArgb(200, 255, 200).ToArgb, f.ButtonColoreRettangoli1.BackColor.ToArgb)
             Assert.Equal(New Size(600, 900), prova.Immagine.Size)
             Assert.Equal(Color.Red.ToArgb, prova.Pixel(50, 40))
-            prova.Chiama("SalvaDatiSuFile", nomeFile)
+            prova.RispondiAlFile(f.SalvaFoglioToolStripMenuItem, risalvato, "Save")
         End Using
-        Assert.Equal(SchedaCompleta(), File.ReadAllLines(nomeFile))
+        Assert.Equal(SchedaCompleta(), File.ReadAllLines(risalvato))
         File.Delete(nomeFile)
+        File.Delete(risalvato)
     End Sub
 
     <Fact>
@@ -106,10 +113,12 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub EsportaImmagineSalvaLaPaginaAGrandezzaPienaInPng()
+    Public Sub EsportaImmagineSalvaLaPaginaAGrandezzaPienaInPngEAnnullaNonScriveNulla()
         Dim nomeFile As String = FileTemporaneo(".png")
+        Dim immagini As String = Path.Combine(FoglioDiProva.CartellaProgramma, "Immagini")
         Using prova As New FoglioDiProva(SchedaCompleta())
-            prova.Chiama("EsportaImmagine", nomeFile)
+            Dim voce As ToolStripMenuItem = prova.Form.EsportaImmagineToolStripMenuItem
+            Assert.Equal("Immagini", prova.RispondiAlFile(voce, nomeFile, "Save"))
             Using esportata As New Bitmap(nomeFile)
                 Assert.Equal(Imaging.ImageFormat.Png.Guid, esportata.RawFormat.Guid)
                 Assert.Equal(New Size(600, 900), esportata.Size)
@@ -119,6 +128,9 @@ Public Class MenuTests
                     Next
                 Next
             End Using
+            Dim prima As String() = Directory.GetFiles(immagini)
+            prova.RispondiAlFile(voce, Nothing)
+            Assert.Equal(prima, Directory.GetFiles(immagini))
         End Using
         File.Delete(nomeFile)
     End Sub
@@ -127,24 +139,14 @@ Public Class MenuTests
     Public Sub AboutMostraNomeEVersioneDelProgramma()
         Dim testi As New List(Of String)
         Using prova As New FoglioDiProva(FoglioDiProva.SchedaVuota())
-            Using orologio As New Timer With {.Interval = 200}
-                AddHandler orologio.Tick,
-                    Sub()
-                        For Each aperta As Form In Application.OpenForms
-                            If aperta IsNot prova.Form Then
-                                testi.Add(aperta.Text)
-                                For Each campo As FieldInfo In aperta.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
-                                    If campo.FieldType Is GetType(String) Then testi.Add(CStr(campo.GetValue(aperta)))
-                                Next
-                                orologio.Stop()
-                                aperta.Close()
-                                Exit For
-                            End If
-                        Next
-                    End Sub
-                orologio.Start()
-                prova.Form.AboutToolStripMenuItem.PerformClick()
-            End Using
+            prova.RispondiAlDialogo(AddressOf prova.Form.AboutToolStripMenuItem.PerformClick,
+                Sub(dialogo)
+                    testi.Add(dialogo.Text)
+                    For Each campo As FieldInfo In dialogo.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
+                        If campo.FieldType Is GetType(String) Then testi.Add(CStr(campo.GetValue(dialogo)))
+                    Next
+                    dialogo.Close()
+                End Sub)
         End Using
         Assert.Contains("Informazioni", testi)
         Assert.Contains("FogliDiQuaderno " & GetType(Form1).Assembly.GetName().Version.ToString, testi)
