@@ -23,7 +23,6 @@ Public Class Ridimensiona
     End Sub
 
     Public Sub RidimensionaControlli(form As Control)
-        If larghezzaIniziale = 0 Or altezzaIniziale = 0 Then Exit Sub
         Dim scalaX As Double = form.Width / larghezzaIniziale
         Dim scalaY As Double = form.Height / altezzaIniziale
         For Each voce As KeyValuePair(Of Control, Rectangle) In controlliIniziali
