@@ -386,7 +386,9 @@ Partial Public Class Form1
         saveFileDialog.InitialDirectory = cartellaImmagini
         ' The full-size page bitmap is saved, not the scaled preview.
         If saveFileDialog.ShowDialog() = DialogResult.OK Then
-            imgFoglio.Save(saveFileDialog.FileName, Imaging.ImageFormat.Png)
+            Using flusso As IO.Stream = saveFileDialog.OpenFile()
+                imgFoglio.Save(flusso, Imaging.ImageFormat.Png)
+            End Using
         End If
     End Sub
 

@@ -114,11 +114,12 @@ Public Class MenuTests
 
     <Fact>
     Public Sub EsportaImmagineSalvaLaPaginaAGrandezzaPienaInPngEAnnullaNonScriveNulla()
-        Dim nomeFile As String = FileTemporaneo(".png")
+        Dim nome As String = Guid.NewGuid().ToString()
         Dim immagini As String = Path.Combine(FoglioDiProva.CartellaProgramma, "Immagini")
+        Dim nomeFile As String = Path.Combine(immagini, nome & ".png")
         Using prova As New FoglioDiProva(SchedaCompleta())
             Dim voce As ToolStripMenuItem = prova.Form.EsportaImmagineToolStripMenuItem
-            Assert.Equal("Immagini", prova.RispondiAlFile(voce, nomeFile, "Save"))
+            Assert.Equal("Immagini", prova.RispondiAlFile(voce, nome, "Save"))
             Using esportata As New Bitmap(nomeFile)
                 Assert.Equal(Imaging.ImageFormat.Png.Guid, esportata.RawFormat.Guid)
                 Assert.Equal(New Size(600, 900), esportata.Size)
