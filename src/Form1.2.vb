@@ -192,12 +192,13 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Both boxes are read together whenever Enter is pressed in either one, so editing one
-    ''' dimension also commits whatever is in the other.
+    ''' dimension also commits whatever is in the other. While either box holds less than 1 (left
+    ''' empty, say) no page can be made, so the current size is kept.
     ''' </summary>
     Private Sub TextBoxDimensioniFoglio_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxDimW.KeyUp, TextBoxDimH.KeyUp
-        If e.KeyCode = Keys.Enter Then
-            larghezzaFoglio = CInt(TextBoxDimW.Text)
-            altezzaFoglio = CInt(TextBoxDimH.Text)
+        If e.KeyCode = Keys.Enter And Val(TextBoxDimW.Text) >= 1 And Val(TextBoxDimH.Text) >= 1 Then
+            larghezzaFoglio = CInt(Val(TextBoxDimW.Text))
+            altezzaFoglio = CInt(Val(TextBoxDimH.Text))
             Call CreaPagina()
         End If
     End Sub
@@ -224,12 +225,13 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' All three margins are re-read together when Enter is pressed in any one of the three boxes.
+    ''' A box left empty reads as 0.
     ''' </summary>
     Private Sub TextBoxMarginiVerticale1_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxMargineSottoVerticale1.KeyUp, TextBoxMargineSopraVerticale1.KeyUp, TextBoxMargineSinistraVerticale1.KeyUp
         If e.KeyCode = Keys.Enter Then
-            lineaVerticaleSingola1.margineSopra = CInt(TextBoxMargineSopraVerticale1.Text)
-            lineaVerticaleSingola1.margineSotto = CInt(TextBoxMargineSottoVerticale1.Text)
-            lineaVerticaleSingola1.margineSn = CInt(TextBoxMargineSinistraVerticale1.Text)
+            lineaVerticaleSingola1.margineSopra = CInt(Val(TextBoxMargineSopraVerticale1.Text))
+            lineaVerticaleSingola1.margineSotto = CInt(Val(TextBoxMargineSottoVerticale1.Text))
+            lineaVerticaleSingola1.margineSn = CInt(Val(TextBoxMargineSinistraVerticale1.Text))
             Call CreaPagina()
         End If
     End Sub
@@ -260,9 +262,9 @@ Partial Public Class Form1
     End Sub
     Private Sub TextBoxMarginiVerticale2_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxMargineSopraVerticale2.KeyUp, TextBoxMargineSottoVerticale2.KeyUp, TextBoxMargineSinistraVerticale2.KeyUp
         If e.KeyCode = Keys.Enter Then
-            lineaVerticaleSingola2.margineSopra = CInt(TextBoxMargineSopraVerticale2.Text)
-            lineaVerticaleSingola2.margineSotto = CInt(TextBoxMargineSottoVerticale2.Text)
-            lineaVerticaleSingola2.margineSn = CInt(TextBoxMargineSinistraVerticale2.Text)
+            lineaVerticaleSingola2.margineSopra = CInt(Val(TextBoxMargineSopraVerticale2.Text))
+            lineaVerticaleSingola2.margineSotto = CInt(Val(TextBoxMargineSottoVerticale2.Text))
+            lineaVerticaleSingola2.margineSn = CInt(Val(TextBoxMargineSinistraVerticale2.Text))
             Call CreaPagina()
         End If
     End Sub
@@ -288,9 +290,9 @@ Partial Public Class Form1
     End Sub
     Private Sub TextBoxMarginiVerticale3_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxMargineSopraVerticale3.KeyUp, TextBoxMargineSottoVerticale3.KeyUp, TextBoxMargineSinistraVerticale3.KeyUp
         If e.KeyCode = Keys.Enter Then
-            lineaVerticaleSingola3.margineSopra = CInt(TextBoxMargineSopraVerticale3.Text)
-            lineaVerticaleSingola3.margineSotto = CInt(TextBoxMargineSottoVerticale3.Text)
-            lineaVerticaleSingola3.margineSn = CInt(TextBoxMargineSinistraVerticale3.Text)
+            lineaVerticaleSingola3.margineSopra = CInt(Val(TextBoxMargineSopraVerticale3.Text))
+            lineaVerticaleSingola3.margineSotto = CInt(Val(TextBoxMargineSottoVerticale3.Text))
+            lineaVerticaleSingola3.margineSn = CInt(Val(TextBoxMargineSinistraVerticale3.Text))
             Call CreaPagina()
         End If
     End Sub
@@ -320,9 +322,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub TextBoxMarginiOrizzontale1_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxMargineSopraOrizzontale1.KeyUp, TextBoxMargineDxOrizzontale1.KeyUp, TextBoxMargineSnOrizzontale1.KeyUp
         If e.KeyCode = Keys.Enter Then
-            lineaOrizzontaleSingola1.margineSopra = CInt(TextBoxMargineSopraOrizzontale1.Text)
-            lineaOrizzontaleSingola1.margineSn = CInt(TextBoxMargineSnOrizzontale1.Text)
-            lineaOrizzontaleSingola1.margineDx = CInt(TextBoxMargineDxOrizzontale1.Text)
+            lineaOrizzontaleSingola1.margineSopra = CInt(Val(TextBoxMargineSopraOrizzontale1.Text))
+            lineaOrizzontaleSingola1.margineSn = CInt(Val(TextBoxMargineSnOrizzontale1.Text))
+            lineaOrizzontaleSingola1.margineDx = CInt(Val(TextBoxMargineDxOrizzontale1.Text))
             Call CreaPagina()
         End If
     End Sub
@@ -348,9 +350,9 @@ Partial Public Class Form1
     End Sub
     Private Sub TextBoxMarginiOrizzontale2_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxMargineSopraOrizzontale2.KeyUp, TextBoxMargineDxOrizzontale2.KeyUp, TextBoxMargineSnOrizzontale2.KeyUp
         If e.KeyCode = Keys.Enter Then
-            lineaOrizzontaleSingola2.margineSopra = CInt(TextBoxMargineSopraOrizzontale2.Text)
-            lineaOrizzontaleSingola2.margineSn = CInt(TextBoxMargineSnOrizzontale2.Text)
-            lineaOrizzontaleSingola2.margineDx = CInt(TextBoxMargineDxOrizzontale2.Text)
+            lineaOrizzontaleSingola2.margineSopra = CInt(Val(TextBoxMargineSopraOrizzontale2.Text))
+            lineaOrizzontaleSingola2.margineSn = CInt(Val(TextBoxMargineSnOrizzontale2.Text))
+            lineaOrizzontaleSingola2.margineDx = CInt(Val(TextBoxMargineDxOrizzontale2.Text))
             Call CreaPagina()
         End If
     End Sub
@@ -376,9 +378,9 @@ Partial Public Class Form1
     End Sub
     Private Sub TextBoxMarginiOrizzontale3_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxMargineSopraOrizzontale3.KeyUp, TextBoxMargineDxOrizzontale3.KeyUp, TextBoxMargineSnOrizzontale3.KeyUp
         If e.KeyCode = Keys.Enter Then
-            lineaOrizzontaleSingola3.margineSopra = CInt(TextBoxMargineSopraOrizzontale3.Text)
-            lineaOrizzontaleSingola3.margineSn = CInt(TextBoxMargineSnOrizzontale3.Text)
-            lineaOrizzontaleSingola3.margineDx = CInt(TextBoxMargineDxOrizzontale3.Text)
+            lineaOrizzontaleSingola3.margineSopra = CInt(Val(TextBoxMargineSopraOrizzontale3.Text))
+            lineaOrizzontaleSingola3.margineSn = CInt(Val(TextBoxMargineSnOrizzontale3.Text))
+            lineaOrizzontaleSingola3.margineDx = CInt(Val(TextBoxMargineDxOrizzontale3.Text))
             Call CreaPagina()
         End If
     End Sub
@@ -413,16 +415,16 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Enter in any of the five boxes re-reads all five, so every box must hold a number, not only
-    ''' the one being edited.
+    ''' Enter in any of the five boxes re-reads all five, not only the one being edited; a box left
+    ''' empty reads as 0.
     ''' </summary>
     Private Sub TextBoxDxVertRip1_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxSopraVertRip1.KeyUp, TextBoxSottoVertRip1.KeyUp, TextBoxSnVertRip1.KeyUp, TextBoxDxVertRip1.KeyUp, TextBoxDistanzaVertRip1.KeyUp
         If e.KeyCode = Keys.Enter Then
-            lineeVerticaliRipetute1.margineSopra = CInt(TextBoxSopraVertRip1.Text)
-            lineeVerticaliRipetute1.margineSotto = CInt(TextBoxSottoVertRip1.Text)
-            lineeVerticaliRipetute1.margineSn = CInt(TextBoxSnVertRip1.Text)
-            lineeVerticaliRipetute1.margineDx = CInt(TextBoxDxVertRip1.Text)
-            lineeVerticaliRipetute1.distanza = CInt(TextBoxDistanzaVertRip1.Text)
+            lineeVerticaliRipetute1.margineSopra = CInt(Val(TextBoxSopraVertRip1.Text))
+            lineeVerticaliRipetute1.margineSotto = CInt(Val(TextBoxSottoVertRip1.Text))
+            lineeVerticaliRipetute1.margineSn = CInt(Val(TextBoxSnVertRip1.Text))
+            lineeVerticaliRipetute1.margineDx = CInt(Val(TextBoxDxVertRip1.Text))
+            lineeVerticaliRipetute1.distanza = CInt(Val(TextBoxDistanzaVertRip1.Text))
             ' A spacing below 10, including 0, is raised to 10. The box is rewritten too, so the
             ' text shown and the value stored agree. For example, typing 3 and pressing Enter
             ' leaves 10 in both.
@@ -459,11 +461,11 @@ Partial Public Class Form1
     End Sub
     Private Sub TextBoxDxVertRip2_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxSopraVertRip2.KeyUp, TextBoxSottoVertRip2.KeyUp, TextBoxSnVertRip2.KeyUp, TextBoxDxVertRip2.KeyUp, TextBoxDistanzaVertRip2.KeyUp
         If e.KeyCode = Keys.Enter Then
-            lineeVerticaliRipetute2.margineSopra = CInt(TextBoxSopraVertRip2.Text)
-            lineeVerticaliRipetute2.margineSotto = CInt(TextBoxSottoVertRip2.Text)
-            lineeVerticaliRipetute2.margineSn = CInt(TextBoxSnVertRip2.Text)
-            lineeVerticaliRipetute2.margineDx = CInt(TextBoxDxVertRip2.Text)
-            lineeVerticaliRipetute2.distanza = CInt(TextBoxDistanzaVertRip2.Text)
+            lineeVerticaliRipetute2.margineSopra = CInt(Val(TextBoxSopraVertRip2.Text))
+            lineeVerticaliRipetute2.margineSotto = CInt(Val(TextBoxSottoVertRip2.Text))
+            lineeVerticaliRipetute2.margineSn = CInt(Val(TextBoxSnVertRip2.Text))
+            lineeVerticaliRipetute2.margineDx = CInt(Val(TextBoxDxVertRip2.Text))
+            lineeVerticaliRipetute2.distanza = CInt(Val(TextBoxDistanzaVertRip2.Text))
             If lineeVerticaliRipetute2.distanza < 10 Then
                 lineeVerticaliRipetute2.distanza = 10
                 TextBoxDistanzaVertRip2.Text = "10"

@@ -3,13 +3,13 @@ Partial Public Class Form1
 
     Private Sub TextBoxDxVertRip3_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxDxVertRip3.KeyUp, TextBoxDistanzaVertRip3.KeyUp, TextBoxSopraVertRip3.KeyUp, TextBoxSottoVertRip3.KeyUp, TextBoxSnVertRip3.KeyUp
         If e.KeyCode = Keys.Enter Then
-            ' Enter in any of the five boxes triggers this, and all five are read together. Every
-            ' box must therefore hold text CInt accepts, and a decimal entry is rounded.
-            lineeVerticaliRipetute3.margineSopra = CInt(TextBoxSopraVertRip3.Text)
-            lineeVerticaliRipetute3.margineSotto = CInt(TextBoxSottoVertRip3.Text)
-            lineeVerticaliRipetute3.margineSn = CInt(TextBoxSnVertRip3.Text)
-            lineeVerticaliRipetute3.margineDx = CInt(TextBoxDxVertRip3.Text)
-            lineeVerticaliRipetute3.distanza = CInt(TextBoxDistanzaVertRip3.Text)
+            ' Enter in any of the five boxes triggers this, and all five are read together. A box
+            ' left empty reads as 0, and a decimal entry is rounded.
+            lineeVerticaliRipetute3.margineSopra = CInt(Val(TextBoxSopraVertRip3.Text))
+            lineeVerticaliRipetute3.margineSotto = CInt(Val(TextBoxSottoVertRip3.Text))
+            lineeVerticaliRipetute3.margineSn = CInt(Val(TextBoxSnVertRip3.Text))
+            lineeVerticaliRipetute3.margineDx = CInt(Val(TextBoxDxVertRip3.Text))
+            lineeVerticaliRipetute3.distanza = CInt(Val(TextBoxDistanzaVertRip3.Text))
             ' The minimum of 10 keeps the drawing loop stepping forward by a positive amount and
             ' keeps lines at least 10 pixels apart. The box is rewritten so it shows the value
             ' actually used.
@@ -50,11 +50,11 @@ Partial Public Class Form1
 
     Private Sub TextBoxDxOrRip1_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxSottoOrRip1.KeyUp, TextBoxDistanzaOrRip1.KeyUp, TextBoxSnOrRip1.KeyUp, TextBoxDxOrRip1.KeyUp, TextBoxSopraOrRip1.KeyUp
         If e.KeyCode = Keys.Enter Then
-            lineeOrizzontaliRipetute1.margineSopra = CInt(TextBoxSopraOrRip1.Text)
-            lineeOrizzontaliRipetute1.margineSotto = CInt(TextBoxSottoOrRip1.Text)
-            lineeOrizzontaliRipetute1.margineSn = CInt(TextBoxSnOrRip1.Text)
-            lineeOrizzontaliRipetute1.margineDx = CInt(TextBoxDxOrRip1.Text)
-            lineeOrizzontaliRipetute1.distanza = CInt(TextBoxDistanzaOrRip1.Text)
+            lineeOrizzontaliRipetute1.margineSopra = CInt(Val(TextBoxSopraOrRip1.Text))
+            lineeOrizzontaliRipetute1.margineSotto = CInt(Val(TextBoxSottoOrRip1.Text))
+            lineeOrizzontaliRipetute1.margineSn = CInt(Val(TextBoxSnOrRip1.Text))
+            lineeOrizzontaliRipetute1.margineDx = CInt(Val(TextBoxDxOrRip1.Text))
+            lineeOrizzontaliRipetute1.distanza = CInt(Val(TextBoxDistanzaOrRip1.Text))
             If lineeOrizzontaliRipetute1.distanza < 10 Then
                 lineeOrizzontaliRipetute1.distanza = 10
                 TextBoxDistanzaOrRip1.Text = "10"
@@ -88,11 +88,11 @@ Partial Public Class Form1
 
     Private Sub TextBoxDxOrRip2_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxSottoOrRip2.KeyUp, TextBoxDistanzaOrRip2.KeyUp, TextBoxSnOrRip2.KeyUp, TextBoxDxOrRip2.KeyUp, TextBoxSopraOrRip2.KeyUp
         If e.KeyCode = Keys.Enter Then
-            lineeOrizzontaliRipetute2.margineSopra = CInt(TextBoxSopraOrRip2.Text)
-            lineeOrizzontaliRipetute2.margineSotto = CInt(TextBoxSottoOrRip2.Text)
-            lineeOrizzontaliRipetute2.margineSn = CInt(TextBoxSnOrRip2.Text)
-            lineeOrizzontaliRipetute2.margineDx = CInt(TextBoxDxOrRip2.Text)
-            lineeOrizzontaliRipetute2.distanza = CInt(TextBoxDistanzaOrRip2.Text)
+            lineeOrizzontaliRipetute2.margineSopra = CInt(Val(TextBoxSopraOrRip2.Text))
+            lineeOrizzontaliRipetute2.margineSotto = CInt(Val(TextBoxSottoOrRip2.Text))
+            lineeOrizzontaliRipetute2.margineSn = CInt(Val(TextBoxSnOrRip2.Text))
+            lineeOrizzontaliRipetute2.margineDx = CInt(Val(TextBoxDxOrRip2.Text))
+            lineeOrizzontaliRipetute2.distanza = CInt(Val(TextBoxDistanzaOrRip2.Text))
             If lineeOrizzontaliRipetute2.distanza < 10 Then
                 lineeOrizzontaliRipetute2.distanza = 10
                 TextBoxDistanzaOrRip2.Text = "10"
@@ -126,11 +126,11 @@ Partial Public Class Form1
 
     Private Sub TextBoxDxOrRip3_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxSottoOrRip3.KeyUp, TextBoxDistanzaOrRip3.KeyUp, TextBoxSnOrRip3.KeyUp, TextBoxDxOrRip3.KeyUp, TextBoxSopraOrRip3.KeyUp
         If e.KeyCode = Keys.Enter Then
-            lineeOrizzontaliRipetute3.margineSopra = CInt(TextBoxSopraOrRip3.Text)
-            lineeOrizzontaliRipetute3.margineSotto = CInt(TextBoxSottoOrRip3.Text)
-            lineeOrizzontaliRipetute3.margineSn = CInt(TextBoxSnOrRip3.Text)
-            lineeOrizzontaliRipetute3.margineDx = CInt(TextBoxDxOrRip3.Text)
-            lineeOrizzontaliRipetute3.distanza = CInt(TextBoxDistanzaOrRip3.Text)
+            lineeOrizzontaliRipetute3.margineSopra = CInt(Val(TextBoxSopraOrRip3.Text))
+            lineeOrizzontaliRipetute3.margineSotto = CInt(Val(TextBoxSottoOrRip3.Text))
+            lineeOrizzontaliRipetute3.margineSn = CInt(Val(TextBoxSnOrRip3.Text))
+            lineeOrizzontaliRipetute3.margineDx = CInt(Val(TextBoxDxOrRip3.Text))
+            lineeOrizzontaliRipetute3.distanza = CInt(Val(TextBoxDistanzaOrRip3.Text))
             If lineeOrizzontaliRipetute3.distanza < 10 Then
                 lineeOrizzontaliRipetute3.distanza = 10
                 TextBoxDistanzaOrRip3.Text = "10"
@@ -164,15 +164,15 @@ Partial Public Class Form1
 
     Private Sub TextBoxrettangoli1_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxAltezzaRettangoli1.KeyUp, TextBoxSottoRettangoli1.KeyUp, TextBoxDistanzaRettangoli1.KeyUp, TextBoxSnRettangoli1.KeyUp, TextBoxDxRettangoli1.KeyUp, TextBoxSopraRettangoli1.KeyUp
         If e.KeyCode = Keys.Enter Then
-            ' No minimum is applied to distanza here, unlike the line handlers. DisegnaRettangoli
-            ' advances by it, so it must be entered positive. All six boxes are read together on
-            ' Enter.
-            rettangoli1.altezza = CInt(TextBoxAltezzaRettangoli1.Text)
-            rettangoli1.distanza = CInt(TextBoxDistanzaRettangoli1.Text)
-            rettangoli1.margineSopra = CInt(TextBoxSopraRettangoli1.Text)
-            rettangoli1.margineSotto = CInt(TextBoxSottoRettangoli1.Text)
-            rettangoli1.margineSn = CInt(TextBoxSnRettangoli1.Text)
-            rettangoli1.margineDx = CInt(TextBoxDxRettangoli1.Text)
+            ' No minimum is applied to distanza here, unlike the line handlers: DisegnaRettangoli
+            ' draws a single band when it is not positive. All six boxes are read together on
+            ' Enter, and a box left empty reads as 0.
+            rettangoli1.altezza = CInt(Val(TextBoxAltezzaRettangoli1.Text))
+            rettangoli1.distanza = CInt(Val(TextBoxDistanzaRettangoli1.Text))
+            rettangoli1.margineSopra = CInt(Val(TextBoxSopraRettangoli1.Text))
+            rettangoli1.margineSotto = CInt(Val(TextBoxSottoRettangoli1.Text))
+            rettangoli1.margineSn = CInt(Val(TextBoxSnRettangoli1.Text))
+            rettangoli1.margineDx = CInt(Val(TextBoxDxRettangoli1.Text))
             CreaPagina()
         End If
     End Sub
@@ -196,12 +196,12 @@ Partial Public Class Form1
 
     Private Sub TextBoxrettangoli2_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxAltezzaRettangoli2.KeyUp, TextBoxSottoRettangoli2.KeyUp, TextBoxDistanzaRettangoli2.KeyUp, TextBoxSnRettangoli2.KeyUp, TextBoxDxRettangoli2.KeyUp, TextBoxSopraRettangoli2.KeyUp
         If e.KeyCode = Keys.Enter Then
-            rettangoli2.altezza = CInt(TextBoxAltezzaRettangoli2.Text)
-            rettangoli2.distanza = CInt(TextBoxDistanzaRettangoli2.Text)
-            rettangoli2.margineSopra = CInt(TextBoxSopraRettangoli2.Text)
-            rettangoli2.margineSotto = CInt(TextBoxSottoRettangoli2.Text)
-            rettangoli2.margineSn = CInt(TextBoxSnRettangoli2.Text)
-            rettangoli2.margineDx = CInt(TextBoxDxRettangoli2.Text)
+            rettangoli2.altezza = CInt(Val(TextBoxAltezzaRettangoli2.Text))
+            rettangoli2.distanza = CInt(Val(TextBoxDistanzaRettangoli2.Text))
+            rettangoli2.margineSopra = CInt(Val(TextBoxSopraRettangoli2.Text))
+            rettangoli2.margineSotto = CInt(Val(TextBoxSottoRettangoli2.Text))
+            rettangoli2.margineSn = CInt(Val(TextBoxSnRettangoli2.Text))
+            rettangoli2.margineDx = CInt(Val(TextBoxDxRettangoli2.Text))
             CreaPagina()
         End If
     End Sub
@@ -225,12 +225,12 @@ Partial Public Class Form1
 
     Private Sub TextBoxrettangoli3_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxAltezzaRettangoli3.KeyUp, TextBoxSottoRettangoli3.KeyUp, TextBoxDistanzaRettangoli3.KeyUp, TextBoxSnRettangoli3.KeyUp, TextBoxDxRettangoli3.KeyUp, TextBoxSopraRettangoli3.KeyUp
         If e.KeyCode = Keys.Enter Then
-            rettangoli3.altezza = CInt(TextBoxAltezzaRettangoli3.Text)
-            rettangoli3.distanza = CInt(TextBoxDistanzaRettangoli3.Text)
-            rettangoli3.margineSopra = CInt(TextBoxSopraRettangoli3.Text)
-            rettangoli3.margineSotto = CInt(TextBoxSottoRettangoli3.Text)
-            rettangoli3.margineSn = CInt(TextBoxSnRettangoli3.Text)
-            rettangoli3.margineDx = CInt(TextBoxDxRettangoli3.Text)
+            rettangoli3.altezza = CInt(Val(TextBoxAltezzaRettangoli3.Text))
+            rettangoli3.distanza = CInt(Val(TextBoxDistanzaRettangoli3.Text))
+            rettangoli3.margineSopra = CInt(Val(TextBoxSopraRettangoli3.Text))
+            rettangoli3.margineSotto = CInt(Val(TextBoxSottoRettangoli3.Text))
+            rettangoli3.margineSn = CInt(Val(TextBoxSnRettangoli3.Text))
+            rettangoli3.margineDx = CInt(Val(TextBoxDxRettangoli3.Text))
             CreaPagina()
         End If
     End Sub
@@ -293,11 +293,12 @@ Partial Public Class Form1
         ' Do...Loop While draws the first band before testing, so one band always appears at
         ' margineSopra, even when that already lies below the lower limit. Example: margineSopra
         ' 20, distanza 30, height 200 and margineSotto 20 give bands at 20, 50, 80, 110, 140 and
-        ' 170. distanza must be positive for y to pass the limit.
+        ' 170. A distanza that is not positive would never take y past the limit, so it stops the
+        ' loop after the first band.
         Do
             graphics.FillRectangle(brush, New Rectangle(x, y, larghezzaRettangolo, rettangolo.altezza))
             y += rettangolo.distanza
-        Loop While y <= altezzaFoglio - rettangolo.margineSotto
+        Loop While y <= altezzaFoglio - rettangolo.margineSotto And rettangolo.distanza > 0
     End Sub
 
     Private Sub DisegnaLineaVerticale(graphics As Graphics, linea As ClassLineaVerticale)

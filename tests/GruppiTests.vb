@@ -101,6 +101,8 @@ Public Class GruppiTests
             Assert.Equal(Color.Black.ToArgb, prova.Pixel(300, 100))
             Assert.Equal(Color.Black.ToArgb, prova.Pixel(300, 319))
             Assert.Equal(Color.White.ToArgb, prova.Pixel(300, 320))
+            FoglioDiProva.Scrivi(f.TextBoxDistanzaRettangoli2, "0")
+            Assert.Equal(20, prova.ContaColonna(300, Color.Black))
         End Using
     End Sub
 

@@ -69,7 +69,11 @@ Public Class PaginaTests
                     FoglioDiProva.Solleva(casella, "OnKeyPress", pressione)
                     Assert.True(pressione.Handled = (tasto = "a"c), casella.Name & " " & AscW(tasto))
                 Next
+                ' Enter on a box left empty commits it as 0, or keeps the page size, and crashes nothing.
+                FoglioDiProva.Scrivi(casella, "")
             Next
+            Assert.Equal(New Size(794, 1123), prova.Immagine.Size)
+            Assert.Equal("10", prova.Form.TextBoxDistanzaOrRip2.Text)
         End Using
     End Sub
 
