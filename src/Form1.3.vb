@@ -243,6 +243,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CreaPagina()
         If risoluzioneImmagine < 1.0F Then Exit Sub
+        ' The previous page is released once the new one has taken its place in PictureBox1.
+        Dim imgPrecedente As Bitmap = imgFoglio
         imgFoglio = New Bitmap(larghezzaFoglio, altezzaFoglio)
         ' Fixes the bitmap's recorded resolution at 96 dpi.
         imgFoglio.SetResolution(96, 96)
@@ -280,6 +282,7 @@ Partial Public Class Form1
             DisegnaLineeOrizzontali(g, lineeOrizzontaliRipetute3)
         End Using
         PictureBox1.Image = imgFoglio
+        If imgPrecedente IsNot Nothing Then imgPrecedente.Dispose()
     End Sub
 
     Private Sub DisegnaRettangoli(graphics As Graphics, rettangolo As ClasseRettangoli)
@@ -299,6 +302,7 @@ Partial Public Class Form1
             graphics.FillRectangle(brush, New Rectangle(x, y, larghezzaRettangolo, rettangolo.altezza))
             y += rettangolo.distanza
         Loop While y <= altezzaFoglio - rettangolo.margineSotto And rettangolo.distanza > 0
+        brush.Dispose()
     End Sub
 
     Private Sub DisegnaLineaVerticale(graphics As Graphics, linea As ClassLineaVerticale)
@@ -311,6 +315,7 @@ Partial Public Class Form1
         Dim x2 As Integer = x1
         Dim y2 As Integer = altezzaFoglio - linea.margineSotto
         graphics.DrawLine(myPen, x1, y1, x2, y2)
+        myPen.Dispose()
     End Sub
 
     Private Sub DisegnaLineaOrizzontale(graphics As Graphics, linea As ClassLineaOrizzontale)
@@ -321,6 +326,7 @@ Partial Public Class Form1
         Dim y1 As Integer = linea.margineSopra
         Dim y2 As Integer = y1
         graphics.DrawLine(myPen, x1, y1, x2, y2)
+        myPen.Dispose()
     End Sub
 
     Private Sub DisegnaLineeVerticali(graphics As Graphics, linea As ClasseLineeRipetute)
@@ -335,6 +341,7 @@ Partial Public Class Form1
             graphics.DrawLine(myPen, x1, y1, x1, y2)
             x1 += linea.distanza
         Loop While x1 <= larghezzaFoglio - linea.margineDx
+        myPen.Dispose()
     End Sub
 
     Private Sub DisegnaLineeOrizzontali(graphics As Graphics, linea As ClasseLineeRipetute)
@@ -349,6 +356,7 @@ Partial Public Class Form1
             graphics.DrawLine(myPen, x1, y1, x2, y1)
             y1 += linea.distanza
         Loop While y1 <= altezzaFoglio - linea.margineSotto
+        myPen.Dispose()
     End Sub
 
 #End Region
