@@ -425,11 +425,9 @@ Partial Public Class Form1
         fileScrivi.WriteLine(StringaLineaVerticaleSingola(lineaVerticaleSingola1))
         fileScrivi.WriteLine(StringaLineaVerticaleSingola(lineaVerticaleSingola2))
         fileScrivi.WriteLine(StringaLineaVerticaleSingola(lineaVerticaleSingola3))
-        ' The argument type selects the ClassLineaOrizzontale overload here. It writes sopra, Sn
-        ' and Dx instead of sopra, sotto and Sn.
-        fileScrivi.WriteLine(StringaLineaVerticaleSingola(lineaOrizzontaleSingola1))
-        fileScrivi.WriteLine(StringaLineaVerticaleSingola(lineaOrizzontaleSingola2))
-        fileScrivi.WriteLine(StringaLineaVerticaleSingola(lineaOrizzontaleSingola3))
+        fileScrivi.WriteLine(StringaLineaOrizzontaleSingola(lineaOrizzontaleSingola1))
+        fileScrivi.WriteLine(StringaLineaOrizzontaleSingola(lineaOrizzontaleSingola2))
+        fileScrivi.WriteLine(StringaLineaOrizzontaleSingola(lineaOrizzontaleSingola3))
         fileScrivi.WriteLine(StringaLineeRipetute(lineeVerticaliRipetute1))
         fileScrivi.WriteLine(StringaLineeRipetute(lineeVerticaliRipetute2))
         fileScrivi.WriteLine(StringaLineeRipetute(lineeVerticaliRipetute3))
@@ -470,7 +468,7 @@ Partial Public Class Form1
     ''' The field order attiva#sopra#Sn#Dx#colore#spessore matches the indexes 0 to 5 that
     ''' CaricaLineaOrizzontaleSingola reads.
     ''' </summary>
-    Private Function StringaLineaVerticaleSingola(lineaV As ClassLineaOrizzontale) As String
+    Private Function StringaLineaOrizzontaleSingola(lineaV As ClassLineaOrizzontale) As String
         Dim stringaLineaV As String = StringaAttiva(lineaV.attiva) & "#"
         stringaLineaV &= lineaV.margineSopra.ToString.Trim & "#"
         stringaLineaV &= lineaV.margineSn.ToString.Trim & "#"
