@@ -38,10 +38,9 @@ Partial Public Class Form1
         Dim colorDialog As New ColorDialog
         colorDialog.FullOpen = True
         colorDialog.Color = lineeOrizzontaliRipetute1.colore
-        Dim risultato As DialogResult = colorDialog.ShowDialog()
         ' Any result other than Cancel is taken as a choice. The button's background mirrors the
         ' colour in use.
-        If risultato <> DialogResult.Cancel Then
+        If colorDialog.ShowDialog() <> DialogResult.Cancel Then
             BtnColoreOrRip1.BackColor = colorDialog.Color
             lineeOrizzontaliRipetute1.colore = colorDialog.Color
             CreaPagina()
@@ -78,8 +77,7 @@ Partial Public Class Form1
         Dim colorDialog As New ColorDialog
         colorDialog.FullOpen = True
         colorDialog.Color = lineeOrizzontaliRipetute2.colore
-        Dim risultato As DialogResult = colorDialog.ShowDialog()
-        If risultato <> DialogResult.Cancel Then
+        If colorDialog.ShowDialog() <> DialogResult.Cancel Then
             BtnColoreOrRip2.BackColor = colorDialog.Color
             lineeOrizzontaliRipetute2.colore = colorDialog.Color
             CreaPagina()
@@ -116,8 +114,7 @@ Partial Public Class Form1
         Dim colorDialog As New ColorDialog
         colorDialog.FullOpen = True
         colorDialog.Color = lineeOrizzontaliRipetute3.colore
-        Dim risultato As DialogResult = colorDialog.ShowDialog()
-        If risultato <> DialogResult.Cancel Then
+        If colorDialog.ShowDialog() <> DialogResult.Cancel Then
             BtnColoreOrRip3.BackColor = colorDialog.Color
             lineeOrizzontaliRipetute3.colore = colorDialog.Color
             CreaPagina()
@@ -154,8 +151,7 @@ Partial Public Class Form1
         Dim colorDialog As New ColorDialog
         colorDialog.FullOpen = True
         colorDialog.Color = rettangoli1.colore
-        Dim risultato As DialogResult = colorDialog.ShowDialog()
-        If risultato <> DialogResult.Cancel Then
+        If colorDialog.ShowDialog() <> DialogResult.Cancel Then
             ButtonColoreRettangoli1.BackColor = colorDialog.Color
             rettangoli1.colore = colorDialog.Color
             CreaPagina()
@@ -186,8 +182,7 @@ Partial Public Class Form1
         Dim colorDialog As New ColorDialog
         colorDialog.FullOpen = True
         colorDialog.Color = rettangoli2.colore
-        Dim risultato As DialogResult = colorDialog.ShowDialog()
-        If risultato <> DialogResult.Cancel Then
+        If colorDialog.ShowDialog() <> DialogResult.Cancel Then
             ButtonColoreRettangoli2.BackColor = colorDialog.Color
             rettangoli2.colore = colorDialog.Color
             CreaPagina()
@@ -215,8 +210,7 @@ Partial Public Class Form1
         Dim colorDialog As New ColorDialog
         colorDialog.FullOpen = True
         colorDialog.Color = rettangoli3.colore
-        Dim risultato As DialogResult = colorDialog.ShowDialog()
-        If risultato <> DialogResult.Cancel Then
+        If colorDialog.ShowDialog() <> DialogResult.Cancel Then
             ButtonColoreRettangoli3.BackColor = colorDialog.Color
             rettangoli3.colore = colorDialog.Color
             CreaPagina()
@@ -530,8 +524,7 @@ Partial Public Class Form1
         openFileDialog.Title = "Apri lo schema di un foglio"
         openFileDialog.InitialDirectory = cartellaArchivio
         openFileDialog.Multiselect = False
-        Dim risultato As DialogResult = openFileDialog.ShowDialog()
-        If risultato = DialogResult.OK Then
+        If openFileDialog.ShowDialog() = DialogResult.OK Then
             CaricaFileDatiFoglio(openFileDialog.FileName)
         End If
     End Sub
