@@ -408,7 +408,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Writes 15 lines in a fixed order: the sheet, three vertical singles, three horizontal
+    ''' Writes 16 lines in a fixed order: the sheet, three vertical singles, three horizontal
     ''' singles, three vertical repeated groups, three horizontal repeated groups, then three
     ''' rectangle groups. CaricaFileDatiFoglio reads them back by position, so both lists must
     ''' change together. The False argument overwrites an existing file.
@@ -530,7 +530,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Each line is handed to its parser by position, so the file must have the 15 lines in the
+    ''' Each line is handed to its parser by position, so the file must have the 16 lines in the
     ''' order SalvaDatiSuFile writes them. The controls are refreshed only after the reader is
     ''' closed.
     ''' </summary>
