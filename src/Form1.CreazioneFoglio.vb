@@ -161,10 +161,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBoxVari_KeyPress(sender As Object, e As KeyPressEventArgs)
-        ' Only digits and three control characters get through: 8 is Backspace, 3 is Ctrl+C and 13
-        ' is Enter. Enter must pass because every KeyUp handler below commits its values only on
-        ' Keys.Enter. Any other key is swallowed by setting Handled.
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 3 And Not Asc(e.KeyChar) = 13 Then
+        ' Only digits and three control characters get through: Backspace, 3 (Ctrl+C) and the
+        ' carriage return of Enter. Enter must pass because every KeyUp handler below commits its
+        ' values only on Keys.Enter. Any other key is swallowed by setting Handled.
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not Asc(e.KeyChar) = 3 And Not e.KeyChar = ControlChars.Cr Then
             e.Handled = True
         End If
     End Sub
